@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class SettingsProviderTests
     <Fact>
     Public Sub SettingsIsTheSynchronizedDefaultAndSavesAndReloads()
